@@ -214,7 +214,7 @@ Partial Public Class Form1
     ''' End stops the whole process at once, closing every form without running their own closing
     ''' events.
     ''' </summary>
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         End
     End Sub
 End Class

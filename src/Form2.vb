@@ -16,7 +16,7 @@ Partial Public Class Form2  ' Close App when we close the form2
     ''' End terminates the process immediately, so every open form, hidden ones included, goes away
     ''' and no later code in the closing sequence runs.
     ''' </summary>
-    Private Sub Form2_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form2_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         End
     End Sub
     ' Pressing Button1 brings up Form1
